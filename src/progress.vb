@@ -1,0 +1,3 @@
+Public Class progress
+
+End Class
