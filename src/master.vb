@@ -55,7 +55,7 @@ Public Class master
 
             ' Closes every open form named "progress", whichever call created it.
             If stage = 2 Then
-                For Each a As Form In System.Windows.Forms.Application.OpenForms
+                For Each a As Form In New ArrayList(System.Windows.Forms.Application.OpenForms)
                     If a.Name = "progress" Then a.Close()
                 Next
             End If
