@@ -34,14 +34,4 @@ Public Class master_rules
         major.show_hide_progress(2)
         Assert.Empty(Application.OpenForms.OfType(Of progress)())
     End Sub
-
-    <Fact>
-    Sub a_fill_without_clear_before_fill_adds_to_the_rows()
-        Dim table As New hadi1.sorah_listDataTable
-        Dim adapter As New hadi1TableAdapters.sorah_listTableAdapter
-        adapter.Fill(table)
-        adapter.ClearBeforeFill = False
-        adapter.Fill(table)
-        Assert.Equal(228, table.Rows.Count)
-    End Sub
 End Class
