@@ -227,11 +227,13 @@ Public Class master
     End Function
 
     ''' <summary>
-    ''' Pads 1 to 9 to two digits. Other values, 0 included, come back unpadded.
+    ''' Pads 0 to 9 to two digits. Other values come back unpadded.
     ''' </summary>
     Public Function zero_remover(ByVal i As Integer) As String
         Dim ii As String = ""
         Select Case i
+            Case 0
+                ii = "00"
             Case 1
                 ii = "01"
             Case 2

@@ -112,19 +112,19 @@ Public Class qoran_form
         font_color_makarem = Chr(34) + " color=" + Chr(34) + "rgb(" + Color.FromArgb(show_makarem).R.ToString + "," + Color.FromArgb(show_makarem).G.ToString + "," + Color.FromArgb(show_makarem).B.ToString + ")" + Chr(34) + ">"
         ' Integer division by 3 turns the stored size into the font size attribute. A stored 18
         ' gives size=6.
-        font_makarem = "<font size=" + Val(major.sett_reader2(15) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(14) + font_color_makarem
+        font_makarem = "<font size=" + (Val(major.sett_reader2(15)) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(14) + font_color_makarem
 
 
         Dim ayeh_number_font_color, font_ayeh As String
         Dim show_ayeh_num As Integer = Val(major.sett_reader2(20))
         ayeh_number_font_color = Chr(34) + " color=" + Chr(34) + "rgb(" + Color.FromArgb(show_ayeh_num).R.ToString + "," + Color.FromArgb(show_ayeh_num).G.ToString + "," + Color.FromArgb(show_ayeh_num).B.ToString + ")" + Chr(34) + ">"
-        font_ayeh = "<font size=" + Val(major.sett_reader2(12) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(11) + ayeh_number_font_color
+        font_ayeh = "<font size=" + (Val(major.sett_reader2(12)) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(11) + ayeh_number_font_color
 
         Dim font_se, font_color_se As String
 
         Dim show_se As Integer = Val(major.sett_reader2(22))
         font_color_se = Chr(34) + " color=" + Chr(34) + "rgb(" + Color.FromArgb(show_se).R.ToString + "," + Color.FromArgb(show_se).G.ToString + "," + Color.FromArgb(show_se).B.ToString + ")" + Chr(34) + ">"
-        font_se = "<font size=" + Val(major.sett_reader2(18) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(17) + font_color_se
+        font_se = "<font size=" + (Val(major.sett_reader2(18)) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(17) + font_color_se
 
         Dim font_color_body As String
 
@@ -212,7 +212,7 @@ Public Class qoran_form
                 ayattttt(pos + 1) = ""
 
                 pos = pos + 2
-                If (makarem_bold_check = "Bold" Or makarem_bold_check = "bold") Then
+                If (arabic_bold_check = "Bold" Or arabic_bold_check = "bold") Then
                     bold_check = "<b>" + ayattttt(pos - 2) + "</b>"
                 Else
                     bold_check = ayattttt(pos - 2)
@@ -246,13 +246,13 @@ Public Class qoran_form
 
         Try
             ' The page is rewritten to 1.htm in the startup folder on every load and then opened
-            ' from disk. If writing fails, the error is swallowed and the browser keeps showing
-            ' the previous page.
+            ' from disk. If writing fails, the error is shown and the browser keeps showing the
+            ' previous page.
             System.IO.File.WriteAllText(Application.StartupPath + "\1.htm", qoran_total, System.Text.Encoding.UTF8)
             Me.WebBrowser1.Navigate(New Uri(Application.StartupPath + "\1.htm"))
             qoran_total = ""
         Catch ex As Exception
-
+            major.msg(ex.ToString)
         End Try
 
         Return ""
@@ -468,6 +468,7 @@ Public Class qoran_form
         ' Nothing is re-rendered after the dialog closes. Changed settings take effect on the next
         ' data_loader call.
         qoo.ShowDialog()
+        qoo.Dispose()
     End Sub
 
     Function txt_color()
@@ -511,8 +512,9 @@ Public Class qoran_form
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        ' Without a translation no element has an id, so nothing scrolls.
-        If Not Me.WebBrowser1.Document.GetElementById("a" + Me.ComboBox2.Text) Is Nothing Then
+        ' Before a page is loaded there is no document, and without a translation no element has
+        ' an id, so nothing scrolls.
+        If Not Me.WebBrowser1.Document Is Nothing AndAlso Not Me.WebBrowser1.Document.GetElementById("a" + Me.ComboBox2.Text) Is Nothing Then
             Me.WebBrowser1.Document.GetElementById("a" + Me.ComboBox2.Text).ScrollIntoView(True)
 
         End If

@@ -16,7 +16,7 @@ Public Class master_rules
         Assert.Equal("13:05", major.oqat_shari_diff_calc("12:55", 10))
         Assert.Equal("04:19", major.oqat_shari_diff_calc("4:42", -23))
         Assert.Equal(0, major.oqat_shari_hour("123:45"))
-        Assert.Equal({"0", "07", "10"}, {major.zero_remover(0), major.zero_remover(7), major.zero_remover(10)})
+        Assert.Equal({"00", "07", "10"}, {major.zero_remover(0), major.zero_remover(7), major.zero_remover(10)})
     End Sub
 
     <Fact>

@@ -8,6 +8,7 @@ Public Class qoran_jobs
         Dim q = open_qoran()
         Assert.Equal(114, q.ListBox1.Items.Count)
         Assert.Equal(-1, q.ListBox1.SelectedIndex)
+        q.ComboBox2.SelectedIndex = 4
         q.TextBox1.Text = "تو"
         Assert.Equal({"توبه", "2", "9"}, {q.selected_soorah.Text, q.ayah_count.Text, q.Label5.Text})
         Assert.Contains("بَرَاءَةٌ مِنَ اللَّهِ", page())
@@ -25,7 +26,9 @@ Public Class qoran_jobs
         q.ComboBox1.SelectedIndex = 2
         Assert.Contains("آغاز به نام خدای رحمان رحیم", page())
         Assert.Equal("2", major.sett_reader2(23))
+        major.sett_writer2(12, "15pt")
         q.CheckBox1.Checked = False
+        Assert.Contains("<font size=5 face=", page())
         Assert.Contains("صِرَاطَ الَّذِينَ أَنْعَمْتَ", page())
         Assert.DoesNotContain("آغاز به نام خدای رحمان رحیم", page())
         Assert.DoesNotContain("id=""a1""", page())
@@ -34,6 +37,14 @@ Public Class qoran_jobs
         Assert.False(q.CheckBox1.Checked)
         q.ListBox1.SelectedIndex = 0
         Assert.Equal(2, q.ComboBox1.SelectedIndex)
+        Dim page_path = IO.Path.Combine(Application.StartupPath, "1.htm")
+        IO.File.Delete(page_path)
+        IO.Directory.CreateDirectory(page_path)
+        Try
+            answer_modal(Sub() q.ListBox1.SelectedIndex = 1, AddressOf dialog_ok, AddressOf dialog_ok)
+        Finally
+            IO.Directory.Delete(page_path)
+        End Try
     End Sub
 
     <Fact>
