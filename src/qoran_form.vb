@@ -137,7 +137,6 @@ Public Class qoran_form
 
 
 
-        Dim makarem_bold_check As String = major.sett_reader2(16)
         Dim pos As Integer
 
 
