@@ -3,7 +3,7 @@ Public Class master
     ''' Setting l is stored in record l*2 of a random-access file with 300-byte records.
     ''' </summary>
     Public Function sett_reader2(ByVal l As Integer) As String
-        Dim value As String = "", value_plus As String = ""
+        Dim value As String = ""
         Dim botenFilenumber As Integer
         Dim path As String
         Try
@@ -20,7 +20,7 @@ Public Class master
     End Function
 
     Public Function sett_writer2(ByVal l As Integer, ByVal va As String) As String
-        Dim value As String = "", value_plus As String = ""
+        Dim value As String = ""
         Dim botenFilenumber As Integer
         Dim path As String
         Try
@@ -38,8 +38,7 @@ Public Class master
         Catch ex As Exception
             MsgBox(" بروز خطا " & ex.ToString)
         End Try
-        Dim a() As Integer = {botenFilenumber}
-        FileClose(a)
+        FileClose(botenFilenumber)
         ' Always an empty string.
         Return value
     End Function
@@ -84,9 +83,7 @@ Public Class master
     Public Function lang_changer_selectable(ByVal lang As String) As Long
         Dim I As System.Windows.Forms.InputLanguage
         Try
-            Dim LANGUAGE2 As Windows.Forms.InputLanguageCollection
-            LANGUAGE2 = InputLanguage.InstalledInputLanguages
-            For Each I In LANGUAGE2
+            For Each I In InputLanguage.InstalledInputLanguages
                 Dim corrent_lang_layout = Left(I.LayoutName, 1)
                 Select Case lang
                     Case "EN"
@@ -158,15 +155,9 @@ Public Class master
     Public Function oqat_shari_diff_calc(ByVal timee As String, ByVal diff As Integer) As String
         Dim minutee As Integer = oqat_shari_minutee(timee)
         Dim houre As Integer = oqat_shari_hour(timee)
-        Dim ho As String
-        Dim mi As String
-        Dim res As String
         ' "5:30" with diff 10 gives 330+10=340, then "05:40".
         Dim r As Integer = houre * 60 + minutee + diff
-        ho = (r \ 60).ToString
-        mi = (r Mod 60).ToString
-        res = zero_remover(Val(ho)) & ":" & zero_remover(Val(mi))
-        Return res
+        Return zero_remover(r \ 60) & ":" & zero_remover(r Mod 60)
     End Function
     Public Function monasebat(ByVal day_num As Integer, ByVal month_num As Integer, ByVal monasebt As Windows.Forms.Control, ByVal sobh As Windows.Forms.Control, ByVal toloo As Windows.Forms.Control, ByVal zohr As Windows.Forms.Control, ByVal maqreb As Windows.Forms.Control) As String
         Dim pc As New System.Globalization.PersianCalendar
