@@ -99,9 +99,9 @@ Public Class qoran_form
         Dim lng_total As Integer = Me.Hadi1.quran_se.Rows.Count
         ' The array has 2001 slots. With three slots per verse after three header slots, that
         ' covers at most 666 verses.
-        Dim ayattttt(2000) As String
+        Dim ayat(2000) As String
         Dim bold_check As String
-        Dim italic_check As String
+        Dim translation_text As String
         Dim sneeder_ayat As String
         Dim show_makarem As Integer = Val(major.sett_reader2(21))
 
@@ -115,10 +115,10 @@ Public Class qoran_form
         font_makarem = "<font size=" + (Val(major.sett_reader2(15)) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(14) + font_color_makarem
 
 
-        Dim ayeh_number_font_color, font_ayeh As String
-        Dim show_ayeh_num As Integer = Val(major.sett_reader2(20))
-        ayeh_number_font_color = Chr(34) + " color=" + Chr(34) + "rgb(" + Color.FromArgb(show_ayeh_num).R.ToString + "," + Color.FromArgb(show_ayeh_num).G.ToString + "," + Color.FromArgb(show_ayeh_num).B.ToString + ")" + Chr(34) + ">"
-        font_ayeh = "<font size=" + (Val(major.sett_reader2(12)) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(11) + ayeh_number_font_color
+        Dim font_color_ayeh, font_ayeh As String
+        Dim show_ayeh As Integer = Val(major.sett_reader2(20))
+        font_color_ayeh = Chr(34) + " color=" + Chr(34) + "rgb(" + Color.FromArgb(show_ayeh).R.ToString + "," + Color.FromArgb(show_ayeh).G.ToString + "," + Color.FromArgb(show_ayeh).B.ToString + ")" + Chr(34) + ">"
+        font_ayeh = "<font size=" + (Val(major.sett_reader2(12)) \ 3).ToString + " face=" + Chr(34) + major.sett_reader2(11) + font_color_ayeh
 
         Dim font_se, font_color_se As String
 
@@ -144,14 +144,14 @@ Public Class qoran_form
             ' Index 8 is surah 9, since the surah number is always the list index plus one. That
             ' surah gets no opening basmala line in either layout.
             If Me.ListBox1.SelectedIndex = 8 Then
-                ayattttt(0) = ""
-                ayattttt(1) = ""
-                ayattttt(2) = ""
+                ayat(0) = ""
+                ayat(1) = ""
+                ayat(2) = ""
                 qoran_total = ""
             Else
-                ayattttt(0) = "بِسْمِ اللّهِ الرَّحْمَنِ الرَّحِيمِ"
-                ayattttt(1) = "به نام خداوند بخشنده بخشايشگر"
-                ayattttt(2) = ""
+                ayat(0) = "بِسْمِ اللّهِ الرَّحْمَنِ الرَّحِيمِ"
+                ayat(1) = "به نام خداوند بخشنده بخشايشگر"
+                ayat(2) = ""
                 qoran_total = "<div dir=" + Chr(34) + "rtl" + Chr(34) + " align=" + Chr(34) + "center" + Chr(34) + ">" + font_ayeh + "بِسْمِ اللّهِ الرَّحْمَنِ الرَّحِيمِ</font></div>" + "<div dir=" + Chr(34) + "rtl" + Chr(34) + "  align=" + Chr(34) + "center" + Chr(34) + " >" + font_makarem + "به نام خداوند بخشنده بخشايشگر</font></div>"
             End If
             pos = 3
@@ -160,12 +160,12 @@ Public Class qoran_form
             ' empty.
             If Me.ListBox1.SelectedIndex = 8 Then
 
-                ayattttt(0) = ""
-                ayattttt(1) = ""
+                ayat(0) = ""
+                ayat(1) = ""
 
             Else
-                ayattttt(0) = "بِسْمِ اللّهِ الرَّحْمَنِ الرَّحِيمِ"
-                ayattttt(1) = ""
+                ayat(0) = "بِسْمِ اللّهِ الرَّحْمَنِ الرَّحِيمِ"
+                ayat(1) = ""
                 qoran_total = "<div dir=" + Chr(34) + "rtl" + Chr(34) + " align=" + Chr(34) + "center" + Chr(34) + ">" + font_ayeh + "بِسْمِ اللّهِ الرَّحْمَنِ الرَّحِيمِ</font></div>"
             End If
 
@@ -179,20 +179,20 @@ Public Class qoran_form
 
             If CheckBox1.Checked Then
                 ' Column 3 holds the Arabic text. The translation column comes from trans_num.
-                ayattttt(pos) = Me.Hadi1.quran_se.Rows(i)(3)
+                ayat(pos) = Me.Hadi1.quran_se.Rows(i)(3)
 
-                ayattttt(pos + 1) = Me.Hadi1.quran_se.Rows(i)(trans_num)
-                ayattttt(pos + 2) = ""
+                ayat(pos + 1) = Me.Hadi1.quran_se.Rows(i)(trans_num)
+                ayat(pos + 2) = ""
                 pos = pos + 3
                 If (arabic_bold_check = "Bold" Or arabic_bold_check = "bold") Then
-                    bold_check = "<b>" + ayattttt(pos - 3) + "</b>"
+                    bold_check = "<b>" + ayat(pos - 3) + "</b>"
 
                 Else
-                    bold_check = ayattttt(pos - 3)
+                    bold_check = ayat(pos - 3)
 
                 End If
 
-                italic_check = ayattttt(pos - 2)
+                translation_text = ayat(pos - 2)
 
                 ' The div ids "a1", "a2", ... are what ComboBox2 scrolls to. Only the translation
                 ' layout emits them.
@@ -201,20 +201,20 @@ Public Class qoran_form
                 ' The body tag in ayeh_text is prepended to the whole page only on the first
                 ' verse, so it lands before the basmala header. Clearing ayeh_text stops it from
                 ' repeating. With zero rows it is never added, but "</body>" still is.
-                qoran_total = ayeh_text + qoran_total + "<div id=" + Chr(34) + "a" + (i + 1).ToString + Chr(34) + " dir=" + Chr(34) + "rtl" + Chr(34) + "><hr>" + font_ayeh + bold_check + "</font>" + font_se + sneeder_ayat + "</font></div><div dir=" + Chr(34) + "rtl" + Chr(34) + ">" + font_makarem + italic_check + "</font></div><div dir=" + Chr(34) + "rtl" + Chr(34) + ">"
-                ayattttt(pos) = ayattttt(pos) + sneeder_ayat
+                qoran_total = ayeh_text + qoran_total + "<div id=" + Chr(34) + "a" + (i + 1).ToString + Chr(34) + " dir=" + Chr(34) + "rtl" + Chr(34) + "><hr>" + font_ayeh + bold_check + "</font>" + font_se + sneeder_ayat + "</font></div><div dir=" + Chr(34) + "rtl" + Chr(34) + ">" + font_makarem + translation_text + "</font></div><div dir=" + Chr(34) + "rtl" + Chr(34) + ">"
+                ayat(pos) = ayat(pos) + sneeder_ayat
                 ayeh_text = ""
             Else
 
-                ayattttt(pos) = Me.Hadi1.quran_se.Rows(i)(3)
+                ayat(pos) = Me.Hadi1.quran_se.Rows(i)(3)
 
-                ayattttt(pos + 1) = ""
+                ayat(pos + 1) = ""
 
                 pos = pos + 2
                 If (arabic_bold_check = "Bold" Or arabic_bold_check = "bold") Then
-                    bold_check = "<b>" + ayattttt(pos - 2) + "</b>"
+                    bold_check = "<b>" + ayat(pos - 2) + "</b>"
                 Else
-                    bold_check = ayattttt(pos - 2)
+                    bold_check = ayat(pos - 2)
                 End If
 
 
@@ -222,7 +222,7 @@ Public Class qoran_form
 
                 qoran_total = ayeh_text + qoran_total + "<div dir=" + Chr(34) + "rtl" + Chr(34) + "><hr>" + font_ayeh + bold_check + "</font>" + font_se + sneeder_ayat + "</font></div>"
 
-                ayattttt(pos) = ayattttt(pos) + sneeder_ayat
+                ayat(pos) = ayat(pos) + sneeder_ayat
                 ayeh_text = ""
             End If
 
@@ -234,9 +234,9 @@ Public Class qoran_form
             ' This trims the array to the header slots plus the per-verse slots. With a
             ' translation, 7 verses give 3 * (7 + 1) = 24, which matches pos ending at 3 + 7 * 3.
             ' Without one, 7 verses give 2 * 8 = 16.
-            Array.Resize(ayattttt, 3 * (lng_total + 1))
+            Array.Resize(ayat, 3 * (lng_total + 1))
         Else
-            Array.Resize(ayattttt, 2 * (lng_total + 1))
+            Array.Resize(ayat, 2 * (lng_total + 1))
         End If
         Me.selected_soorah.Text = Me.ListBox1.Text
         Me.ayah_count.Text = lng_total.ToString
@@ -280,7 +280,7 @@ Public Class qoran_form
 
             ' The audio file is named by surah number, so index 0 becomes "1.wma". If the file is
             ' missing, the method leaves with the player stopped and its URL unchanged.
-            Dim sou As String = major.pathh("\data\sound\qoran\" + (Val(Me.ListBox1.SelectedIndex) + 1).ToString + ".wma")
+            Dim sou As String = major.pathh("\data\sound\qoran\" + (Me.ListBox1.SelectedIndex + 1).ToString + ".wma")
             If IO.File.Exists(sou) Then
 
             Else
